@@ -13,9 +13,7 @@ Public Class XPESsetup
 	End Sub
 
 	Private Sub btnTools_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTools.Click
-		' The working directory, not this program's own folder; the two differ when it is launched
-		' from elsewhere.
-		Dim setupPath As String = System.IO.Directory.GetCurrentDirectory.ToString()
+		Dim setupPath As String = AppDomain.CurrentDomain.BaseDirectory
 		Process.Start(setupPath + "\setup.exe")
 	End Sub
 

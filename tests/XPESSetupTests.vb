@@ -22,4 +22,27 @@ Public Class XPESSetupTests
 		Assert.True(form.IsDisposed)
 	End Sub
 
+	<Fact()> _
+	Public Sub InstallToolsStartsTheSetupBesideTheProgram()
+		Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+		Directory.CreateDirectory(folder)
+		Dim before As String = Directory.GetCurrentDirectory()
+		Directory.SetCurrentDirectory(folder)
+		Try
+			Dim form As New XPESsetup
+			form.Show()
+			CType(form.Controls("btnTools"), Button).PerformClick()
+			Dim log As String = Path.Combine(folder, "setup.log")
+			Dim waited As Integer = 0
+			While Not File.Exists(log) AndAlso waited < 5000
+				System.Threading.Thread.Sleep(100)
+				waited += 100
+			End While
+			Assert.Contains("setup.exe started", File.ReadAllText(log))
+			form.Close()
+		Finally
+			Directory.SetCurrentDirectory(before)
+		End Try
+	End Sub
+
 End Class
